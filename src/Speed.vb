@@ -3,7 +3,7 @@ Public Class Speed
     Dim B1, T1, A1, B2, T2 As Decimal
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        On Error Resume Next
+        On Error GoTo Failed
 
         If first.Checked = True Then B1 = 3.0
         If second.Checked = True Then B1 = 1.857
@@ -20,6 +20,9 @@ Public Class Speed
         ' give about 35.32 km/h.
         A1 = Val(rpm.Text) / B2 * T1 / 1000 ^ 2 * 60
         answer.Text = String.Format("{0:##00.00}km/h", A1)
+        Exit Sub
+Failed:
+        answer.Text = ""
     End Sub
 
 End Class

@@ -32,21 +32,25 @@ Public Class SpeedTests
     End Sub
 
     <Fact>
-    Public Sub ZeroSprocketRaisesErrorBox()
-        Assert.Equal({"エラー"}, ClickAndCloseBoxes("0", "45"))
-        Assert.Equal({"エラー"}, ClickAndCloseBoxes("14", "0"))
+    Public Sub ZeroSprocketRaisesErrorBoxAndClearsAnswer()
+        Using form As New WindowsApplication1.Speed()
+            form.Show()
+            form.Button1.PerformClick()
+            Assert.Equal({"エラー"}, ClickAndCloseBoxes(form, "0", "45"))
+            Assert.Equal("", form.answer.Text)
+            Assert.Equal({"エラー"}, ClickAndCloseBoxes(form, "14", "0"))
+        End Using
     End Sub
 
     'MsgBox is modal: a timer closes each box that opens and keeps its title.
-    Private Function ClickAndCloseBoxes(front As String, rear As String) As List(Of String)
+    Private Function ClickAndCloseBoxes(form As WindowsApplication1.Speed, front As String, rear As String) As List(Of String)
         Dim titles As New List(Of String)
-        Using form As New WindowsApplication1.Speed(), timer As New Timer With {.Interval = 200}
+        Using timer As New Timer With {.Interval = 200}
             AddHandler timer.Tick, Sub()
                                        For Each open As Form In Application.OpenForms
                                            If open IsNot form Then titles.Add(open.Text) : open.Close() : Exit For
                                        Next
                                    End Sub
-            form.Show()
             form.f.Text = front : form.r.Text = rear
             timer.Start()
             form.Button1.PerformClick()
